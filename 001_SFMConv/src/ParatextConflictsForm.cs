@@ -116,6 +116,9 @@ namespace SFMConv
 				if (_grid.IsCurrentCellDirty)
 					_grid.CommitEdit(DataGridViewDataErrorContexts.Commit);
 			};
+			// Mono toggles a clicked check box without marking the cell dirty, so the click
+			// commits it too.
+			_grid.CellContentClick += (s, e) => _grid.CommitEdit(DataGridViewDataErrorContexts.Commit);
 			// Fires for programmatic changes from SetAll too, so the tally also follows Tick all
 			// and Untick all.
 			_grid.CellValueChanged += (s, e) => UpdateCount();
