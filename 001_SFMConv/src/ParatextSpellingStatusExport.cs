@@ -133,7 +133,7 @@ namespace SFMConv
 			var good = new HashSet<string>(goodWords, StringComparer.Ordinal);
 			// A word that is both a misspelling key and another correction's value counts as good,
 			// and the correction loop then skips it.
-			good.UnionWith(corrections.Select(c => c.Value).Where(v => !string.IsNullOrEmpty(v)));
+			good.UnionWith(corrections.Select(c => c.Value).Where(IsSingleWord));
 
 			// Sorted so new statuses are appended in a stable ordinal order from run to run.
 			foreach (var word in good.OrderBy(w => w, StringComparer.Ordinal))
